@@ -9,9 +9,9 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        ' CodeBase is the path of the running assembly, so dir is the folder the program was
-        ' started from.
-        dir = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        ' Location is the file path of the running assembly, so dir is the folder that holds the
+        ' program and its photos.
+        dir = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
 
         ' And binds tighter than Or, so each test reads (H and W) Or (W and H) and matches the
         ' same resolution in either orientation. A screen size not listed here leaves riso
