@@ -4,8 +4,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs whenever the selection changes, including when code sets SelectedIndex or SelectedItem,
     ''' so it can run during form setup before the user picks anything. Each call replaces the photo
-    ''' in PictureBox14 with a newly loaded Bitmap. The item text is the only key, and no other
-    ''' table links plants to files.
+    ''' in PictureBox14 with a newly loaded Bitmap and disposes the one it replaced. The item text
+    ''' is the only key, and no other table links plants to files.
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' SelectedItem is an Object compared late-bound with String literals, so an item matches
@@ -14,6 +14,7 @@ Partial Public Class Form1
         ' Else, so an item with no Case here leaves the previous photo on screen without any
         ' error. Adding a plant to the list therefore needs both a matching Case and a file. Only
         ' the first matching Case runs, so a repeated label would never reach its later copy.
+        Dim old As Image = PictureBox14.Image
         Select Case ComboBox1.SelectedItem
             Case "Abete"
                 ' dir is joined with a name that already starts with a forward slash, which both
@@ -502,6 +503,7 @@ Partial Public Class Form1
                 PictureBox14.Image = New Bitmap(dir & "/zenzero.jpg")
 
         End Select
+        If old IsNot Nothing AndAlso old IsNot PictureBox14.Image Then old.Dispose()
     End Sub
 
 End Class

@@ -55,7 +55,7 @@ Partial Public Class Form1
                 "Impacchi:" & ControlChars.CrLf & ControlChars.CrLf & _
                 "Far bollire per 2-3 minuti gr.15 di radice di Bardana in ml.100 d'acqua e lasciare infondere per 10 minuti, filtrare. Applicare sulla parte interessata una garza " & _
                 "imbevuta del decotto per circa 30 minuti." & ControlChars.CrLf & ControlChars.CrLf & _
-                "Applicare sulla pelle affetta da acne, per 30 min. fette di pomodoro e poi risciacquare con acqua corrente, il giorno successivo applicare foglie di acetosella schiacciate." & _
+                "Applicare sulla pelle affetta da acne, per 30 min. fette di pomodoro e poi risciacquare con acqua corrente, il giorno successivo applicare foglie di acetosella schiacciate. " & _
                 "Ripetere il trattamento per qualche giorno."
 
 
