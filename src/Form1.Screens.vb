@@ -11,7 +11,7 @@ Partial Public Class Form1
 
         ' Location is the file path of the running assembly, so dir is the folder that holds the
         ' program and its photos.
-        dir = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
+        dir = Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location)
 
         ' And binds tighter than Or, so each test reads (H and W) Or (W and H) and matches the
         ' same resolution in either orientation. A screen size not listed here leaves riso
@@ -54,10 +54,10 @@ Partial Public Class Form1
    
     Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
 
-        Dim scaleH As Double
+        Dim landscapeScaleV As Double
         Dim scaleV As Double
         Dim scale As Double
-        Dim scale2 As Double
+        Dim landscapeScale As Double
 
         ' Coordinates are design values for a 240x320 ("bassa") or 240x400 ("alta") portrait
         ' screen, multiplied by the form's actual size. For example, a form 480 wide gives scale =
@@ -69,8 +69,8 @@ Partial Public Class Form1
                 scale = Me.Width / 240
                 scaleV = Me.Height / 320
 
-                scale2 = Me.Width / 320
-                scaleH = Me.Height / 240
+                landscapeScale = Me.Width / 320
+                landscapeScaleV = Me.Height / 240
 
                 ' Orientation comes from the screen bounds, not the form size. Landscape only
                 ' shows Panel4 over the other screens and places Label6, so the portrait controls
@@ -95,7 +95,7 @@ Partial Public Class Form1
 
                 Else
 
-                    Label6.Location = New Point(40 * scale2, 110 * scaleH)
+                    Label6.Location = New Point(40 * landscapeScale, 110 * landscapeScaleV)
                     Panel4.Visible = True
 
                 End If
@@ -104,8 +104,8 @@ Partial Public Class Form1
                 scale = Me.Width / 240
                 scaleV = Me.Height / 400
 
-                scale2 = Me.Width / 400
-                scaleH = Me.Height / 240
+                landscapeScale = Me.Width / 400
+                landscapeScaleV = Me.Height / 240
 
                 If System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height > System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width Then
 
@@ -126,7 +126,7 @@ Partial Public Class Form1
                 Else
 
 
-                    Label6.Location = New Point(80 * scale2, 110 * scaleH)
+                    Label6.Location = New Point(80 * landscapeScale, 110 * landscapeScaleV)
                     Panel4.Visible = True
 
                 End If
